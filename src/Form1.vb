@@ -27,12 +27,12 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox1.Text = ""
-        If ye.Text = "" Or ho.Text = "" Then
+        If ye.Text = "" Or ho.Text = "" Or Not IsNumeric(ye.Text) Or Not IsNumeric(ho.Text) Then
             MessageBox.Show("利用期間を入力してください。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Else
             ' Years become months here, then the extra months are added, so 2 years 3 months give
-            ' 27. CDbl throws on non-numeric text.
+            ' 27. Text that isn't a number gets the message above.
             TextBox1.Text = CDbl(ye.Text) * 12
             use.Text = CDbl(TextBox1.Text) + CDbl(ho.Text)
         End If
@@ -40,7 +40,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The fee and the months must first be set by the other two buttons.
-        If use.Text = "" Or money.Text = "" Then
+        If use.Text = "" Or money.Text = "" Or Not IsNumeric(use.Text) Then
             MsgBox("入力されていない項目があります。")
         Else
             TextBox2.Text = money.Text

@@ -66,9 +66,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Button2WithAnEmptyFieldShowsTheError()
+    Public Sub Button2WithAnEmptyOrNonNumericFieldShowsTheError()
         Using f = ShownForm()
             Find(f, "ye").Text = "2"
+            Assert.Equal("利用期間を入力してください。", BoxTextAfterClick(f, Find(f, "Button2")))
+            Assert.Equal("", Find(f, "use").Text)
+            Find(f, "ho").Text = "abc"
             Assert.Equal("利用期間を入力してください。", BoxTextAfterClick(f, Find(f, "Button2")))
             Assert.Equal("", Find(f, "use").Text)
         End Using
@@ -90,10 +93,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Button3WithoutFeeOrMonthsShowsTheErrorAndFillsNothing()
+    Public Sub Button3WithoutFeeOrNumericMonthsShowsTheErrorAndFillsNothing()
         Using f = ShownForm()
             Find(f, "ka").Checked = True
             Find(f, "Button1").PerformClick()
+            Assert.Equal("入力されていない項目があります。", BoxTextAfterClick(f, Find(f, "Button3")))
+            Assert.Equal("", Find(f, "TextBox2").Text & Find(f, "TextBox3").Text & Find(f, "TextBox4").Text)
+            Find(f, "use").Text = "abc"
             Assert.Equal("入力されていない項目があります。", BoxTextAfterClick(f, Find(f, "Button3")))
             Assert.Equal("", Find(f, "TextBox2").Text & Find(f, "TextBox3").Text & Find(f, "TextBox4").Text)
         End Using
