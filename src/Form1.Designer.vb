@@ -22,7 +22,7 @@ Partial Class Form1
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.ftth = New System.Windows.Forms.RadioButton
-        Me.x = New System.Windows.Forms.RadioButton
+        Me.twoWire = New System.Windows.Forms.RadioButton
         Me.ka = New System.Windows.Forms.RadioButton
         Me.money = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
@@ -57,7 +57,7 @@ Partial Class Form1
         '
         Me.GroupBox1.Controls.Add(Me.Button1)
         Me.GroupBox1.Controls.Add(Me.ftth)
-        Me.GroupBox1.Controls.Add(Me.x)
+        Me.GroupBox1.Controls.Add(Me.twoWire)
         Me.GroupBox1.Controls.Add(Me.ka)
         Me.GroupBox1.Location = New System.Drawing.Point(13, 13)
         Me.GroupBox1.Name = "GroupBox1"
@@ -82,14 +82,14 @@ Partial Class Form1
         Me.ftth.TabIndex = 2
         Me.ftth.Text = "4線式メタルケーブル・光ファイバー"
         '
-        'x
+        'twoWire
         '
-        Me.x.AutoSize = True
-        Me.x.Location = New System.Drawing.Point(7, 42)
-        Me.x.Name = "x"
-        Me.x.Size = New System.Drawing.Size(181, 16)
-        Me.x.TabIndex = 1
-        Me.x.Text = "2線式メタルケーブル・着信用電話"
+        Me.twoWire.AutoSize = True
+        Me.twoWire.Location = New System.Drawing.Point(7, 42)
+        Me.twoWire.Name = "twoWire"
+        Me.twoWire.Size = New System.Drawing.Size(181, 16)
+        Me.twoWire.TabIndex = 1
+        Me.twoWire.Text = "2線式メタルケーブル・着信用電話"
         '
         'ka
         '
@@ -357,7 +357,7 @@ Partial Class Form1
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents ftth As System.Windows.Forms.RadioButton
-    Friend WithEvents x As System.Windows.Forms.RadioButton
+    Friend WithEvents twoWire As System.Windows.Forms.RadioButton
     Friend WithEvents ka As System.Windows.Forms.RadioButton
     Friend WithEvents money As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

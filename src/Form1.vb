@@ -3,23 +3,23 @@ Option Explicit On
 Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If ka.Checked = False And x.Checked = False And ftth.Checked = False Then
+        If ka.Checked = False And twoWire.Checked = False And ftth.Checked = False Then
             MessageBox.Show("ご利用の種類が選択されていません。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         ElseIf ka.Checked = True Then
-            x.Checked = False
+            twoWire.Checked = False
             ftth.Checked = False
             money.Text = ""
             ' Same fee as the second line type.
             money.Text = "37800"
-        ElseIf x.Checked = True Then
+        ElseIf twoWire.Checked = True Then
             ka.Checked = False
             ftth.Checked = False
             money.Text = ""
             money.Text = "37800"
         ElseIf ftth.Checked = True Then
             ka.Checked = False
-            x.Checked = False
+            twoWire.Checked = False
             money.Text = ""
             money.Text = "53550"
         End If

@@ -38,7 +38,7 @@ Public Class Form1Tests
             Find(f, "ka").Checked = True
             Find(f, "Button1").PerformClick()
             Assert.Equal("37800", Find(f, "money").Text)
-            Find(f, "x").Checked = True
+            Find(f, "twoWire").Checked = True
             Find(f, "Button1").PerformClick()
             Assert.Equal("37800", Find(f, "money").Text)
             Find(f, "ftth").Checked = True
