@@ -30,7 +30,7 @@ Partial Class Form1
         Me.time = New System.Windows.Forms.Label
         Me.ye = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.ho = New System.Windows.Forms.TextBox
+        Me.months = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
         Me.Button2 = New System.Windows.Forms.Button
         Me.Label5 = New System.Windows.Forms.Label
@@ -150,13 +150,13 @@ Partial Class Form1
         Me.Label3.TabIndex = 6
         Me.Label3.Text = "年"
         '
-        'ho
+        'months
         '
-        Me.ho.Font = New System.Drawing.Font("MS UI Gothic", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ho.Location = New System.Drawing.Point(320, 34)
-        Me.ho.Name = "ho"
-        Me.ho.Size = New System.Drawing.Size(54, 28)
-        Me.ho.TabIndex = 7
+        Me.months.Font = New System.Drawing.Font("MS UI Gothic", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.months.Location = New System.Drawing.Point(320, 34)
+        Me.months.Name = "months"
+        Me.months.Size = New System.Drawing.Size(54, 28)
+        Me.months.TabIndex = 7
         '
         'Label4
         '
@@ -335,7 +335,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.ho)
+        Me.Controls.Add(Me.months)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.ye)
         Me.Controls.Add(Me.time)
@@ -365,7 +365,7 @@ Partial Class Form1
     Friend WithEvents time As System.Windows.Forms.Label
     Friend WithEvents ye As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ho As System.Windows.Forms.TextBox
+    Friend WithEvents months As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label

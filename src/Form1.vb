@@ -27,14 +27,14 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox1.Text = ""
-        If ye.Text = "" Or ho.Text = "" Or Not IsNumeric(ye.Text) Or Not IsNumeric(ho.Text) Then
+        If ye.Text = "" Or months.Text = "" Or Not IsNumeric(ye.Text) Or Not IsNumeric(months.Text) Then
             MessageBox.Show("利用期間を入力してください。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Else
             ' Years become months here, then the extra months are added, so 2 years 3 months give
             ' 27. Text that isn't a number gets the message above.
             TextBox1.Text = CDbl(ye.Text) * 12
-            use.Text = CDbl(TextBox1.Text) + CDbl(ho.Text)
+            use.Text = CDbl(TextBox1.Text) + CDbl(months.Text)
         End If
     End Sub
 

@@ -59,7 +59,7 @@ Public Class Form1Tests
     Public Sub Button2TurnsYearsAndMonthsIntoMonths()
         Using f = ShownForm()
             Find(f, "ye").Text = "2"
-            Find(f, "ho").Text = "3"
+            Find(f, "months").Text = "3"
             Find(f, "Button2").PerformClick()
             Assert.Equal("27", Find(f, "use").Text)
         End Using
@@ -71,7 +71,7 @@ Public Class Form1Tests
             Find(f, "ye").Text = "2"
             Assert.Equal("利用期間を入力してください。", BoxTextAfterClick(f, Find(f, "Button2")))
             Assert.Equal("", Find(f, "use").Text)
-            Find(f, "ho").Text = "abc"
+            Find(f, "months").Text = "abc"
             Assert.Equal("利用期間を入力してください。", BoxTextAfterClick(f, Find(f, "Button2")))
             Assert.Equal("", Find(f, "use").Text)
         End Using
@@ -83,7 +83,7 @@ Public Class Form1Tests
             Find(f, "ftth").Checked = True
             Find(f, "Button1").PerformClick()
             Find(f, "ye").Text = "2"
-            Find(f, "ho").Text = "3"
+            Find(f, "months").Text = "3"
             Find(f, "Button2").PerformClick()
             Find(f, "Button3").PerformClick()
             Assert.Equal("53550", Find(f, "TextBox2").Text)
