@@ -27,7 +27,7 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox1.Text = ""
-        If ye.Text = "" Or months.Text = "" Or Not IsNumeric(ye.Text) Or Not IsNumeric(months.Text) Then
+        If Not IsNumeric(ye.Text) Or Not IsNumeric(months.Text) Then
             MessageBox.Show("利用期間を入力してください。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Else
@@ -40,7 +40,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The fee and the months must first be set by the other two buttons.
-        If use.Text = "" Or money.Text = "" Or Not IsNumeric(use.Text) Then
+        If Not IsNumeric(use.Text) Or money.Text = "" Then
             MsgBox("入力されていない項目があります。")
         Else
             TextBox2.Text = money.Text
